@@ -25,10 +25,14 @@ Public Class DropInfo
     Public Property TargetElement As DependencyObject
     Public Property DropPoint As Point
     Public Property Data As Object
-    ''' <summary>
-    ''' Nothing here keeps Effects and DropOperation in agreement.
-    ''' </summary>
     Public Property Effects As DragDropEffects
     Public Property DropOperation As DragDropOperation
+        Get
+            Return CType(Effects, DragDropOperation)
+        End Get
+        Set(value As DragDropOperation)
+            Effects = CType(value, DragDropEffects)
+        End Set
+    End Property
 
 End Class
