@@ -6,7 +6,7 @@ Imports System.Windows
 ''' operation.
 ''' </summary>
 Public Enum DragDropOperation
-    None = 0
+    None = DragDropEffects.None
     Copy = DragDropEffects.Copy
     Move = DragDropEffects.Move
     Link = DragDropEffects.Link
